@@ -1,0 +1,117 @@
+Imports Janus.Windows.EditControls
+Imports Janus.Windows
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class pmMessageBox
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(pmMessageBox))
+        Dim Panel1 As System.Windows.Forms.Panel
+        Dim Panel2 As System.Windows.Forms.Panel
+        Me.picIcon = New System.Windows.Forms.PictureBox()
+        Me.lblHeader = New System.Windows.Forms.Label()
+        Me.btnClose = New Janus.Windows.EditControls.UIButton()
+        Me.txtDetailedMessage = New System.Windows.Forms.RichTextBox()
+        Panel1 = New System.Windows.Forms.Panel()
+        Panel2 = New System.Windows.Forms.Panel()
+        Panel1.SuspendLayout()
+        CType(Me.picIcon, System.ComponentModel.ISupportInitialize).BeginInit()
+        Panel2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        resources.ApplyResources(Panel1, "Panel1")
+        Panel1.BackColor = System.Drawing.Color.Black
+        Panel1.Controls.Add(Me.picIcon)
+        Panel1.Controls.Add(Me.lblHeader)
+        Panel1.Name = "Panel1"
+        '
+        'picIcon
+        '
+        resources.ApplyResources(Me.picIcon, "picIcon")
+        Me.picIcon.Name = "picIcon"
+        Me.picIcon.TabStop = False
+        '
+        'lblHeader
+        '
+        resources.ApplyResources(Me.lblHeader, "lblHeader")
+        Me.lblHeader.BackColor = System.Drawing.Color.Transparent
+        Me.lblHeader.ForeColor = System.Drawing.Color.Goldenrod
+        Me.lblHeader.Name = "lblHeader"
+        '
+        'Panel2
+        '
+        resources.ApplyResources(Panel2, "Panel2")
+        Panel2.BackColor = System.Drawing.Color.Black
+        Panel2.Controls.Add(Me.btnClose)
+        Panel2.Name = "Panel2"
+        '
+        'btnClose
+        '
+        resources.ApplyResources(Me.btnClose, "btnClose")
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.StateStyles.FormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btnClose.StateStyles.FormatStyle.BackColorGradient = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(59, Byte), Integer), CType(CType(59, Byte), Integer))
+        Me.btnClose.StateStyles.FormatStyle.BackgroundGradientMode = Janus.Windows.UI.BackgroundGradientMode.Backward
+        Me.btnClose.StateStyles.FormatStyle.ForeColor = System.Drawing.Color.Silver
+        Me.btnClose.UseThemes = False
+        '
+        'txtDetailedMessage
+        '
+        resources.ApplyResources(Me.txtDetailedMessage, "txtDetailedMessage")
+        Me.txtDetailedMessage.BackColor = System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(32, Byte), Integer), CType(CType(32, Byte), Integer))
+        Me.txtDetailedMessage.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtDetailedMessage.CausesValidation = False
+        Me.txtDetailedMessage.Cursor = System.Windows.Forms.Cursors.Default
+        Me.txtDetailedMessage.ForeColor = System.Drawing.Color.LightGray
+        Me.txtDetailedMessage.Name = "txtDetailedMessage"
+        Me.txtDetailedMessage.ReadOnly = True
+        Me.txtDetailedMessage.TabStop = False
+        '
+        'pmMessageBox
+        '
+        Me.AcceptButton = Me.btnClose
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(32, Byte), Integer), CType(CType(32, Byte), Integer))
+        resources.ApplyResources(Me, "$this")
+        Me.Controls.Add(Panel2)
+        Me.Controls.Add(Panel1)
+        Me.Controls.Add(Me.txtDetailedMessage)
+        Me.DoubleBuffered = True
+        Me.ForeColor = System.Drawing.Color.Silver
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "pmMessageBox"
+        Panel1.ResumeLayout(False)
+        Panel1.PerformLayout()
+        CType(Me.picIcon, System.ComponentModel.ISupportInitialize).EndInit()
+        Panel2.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents btnClose As UIButton
+    Friend WithEvents lblHeader As System.Windows.Forms.Label
+    Friend WithEvents txtDetailedMessage As System.Windows.Forms.RichTextBox
+    Friend WithEvents picIcon As System.Windows.Forms.PictureBox
+End Class
