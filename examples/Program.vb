@@ -47,13 +47,9 @@ Module Program
             Case "show"
                 Console.WriteLine(DialogMgr.Instance().ShowDialog(New OkCancelBox(message, title)).ToString())
             Case "errorbox"
-                Using box As New ErrorBox(message, title)
-                    Console.WriteLine(box.ShowDialog(mainWindow).ToString())
-                End Using
+                ShowModal(New ErrorBox(message, title), mainWindow)
             Case "ok"
-                Using box As New OkBox(message, title)
-                    Console.WriteLine(box.ShowDialog(mainWindow).ToString())
-                End Using
+                ShowModal(New OkBox(message, title), mainWindow)
             Case "okdisplay"
                 ' The box stands open with no button while the caller works, then the caller closes it.
                 Using box As New OkBox(True, message, title)
@@ -68,26 +64,28 @@ Module Program
                     Console.WriteLine(box.DialogResult.ToString())
                 End Using
             Case "okcancel"
-                Using box As New OkCancelBox(message, title)
-                    Console.WriteLine(box.ShowDialog(mainWindow).ToString())
-                End Using
+                ShowModal(New OkCancelBox(message, title), mainWindow)
             Case "list"
-                Using box As New OkCancelListBox(message, _Args.Skip(3).ToArray(), title)
-                    Console.WriteLine(box.ShowDialog(mainWindow).ToString())
-                    Console.WriteLine(box.SelectedValue)
-                End Using
+                Dim box As New OkCancelListBox(message, _Args.Skip(3).ToArray(), title)
+                ShowModal(box, mainWindow)
+                Console.WriteLine(box.SelectedValue)
             Case "yesnobox"
-                Using box As New YesNoBox(message, title, If(_Args.Length > 3, Arg(3), "Yes"), If(_Args.Length > 4, Arg(4), "No"))
-                    Console.WriteLine(box.ShowDialog(mainWindow).ToString())
-                End Using
+                ShowModal(New YesNoBox(message, title, If(_Args.Length > 3, Arg(3), "Yes"), If(_Args.Length > 4, Arg(4), "No")), mainWindow)
             Case "yesnocancel"
-                Using box As New YesNoCancelBox(message, title)
-                    Console.WriteLine(box.ShowDialog(mainWindow).ToString())
-                End Using
+                ShowModal(New YesNoCancelBox(message, title), mainWindow)
             Case Else
                 Console.WriteLine("unknown dialog: " & _Args(0))
         End Select
         mainWindow.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Shows a box modal to the main window, as a caller does, prints its result and disposes of it.
+    ''' </summary>
+    Private Sub ShowModal(box As Form, owner As Form)
+        Using box
+            Console.WriteLine(box.ShowDialog(owner).ToString())
+        End Using
     End Sub
 
 End Module
