@@ -65,7 +65,6 @@ Namespace EditControls
 
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
             ResumeLayout(False)
-            Invalidate(True)
         End Sub
     End Class
 
