@@ -11,6 +11,7 @@ Friend Class PromptToContinueBox
         txtDetailedMessage.Text = If(String.IsNullOrEmpty(theContents), "There are no details about this error", theContents)
         Dim theIcon As New Drawing.Icon(SystemIcons.Warning, 32, 32)
         picIcon.Image = theIcon.ToBitmap()
+        theIcon.Dispose()
     End Sub
 
 #End Region

@@ -9,6 +9,7 @@ Friend Class PromptYesNo
         ' The 32x32 question icon becomes a bitmap for the PictureBox.
         Dim appIcon As New System.Drawing.Icon(SystemIcons.Question, 32, 32), _
             bmp As Bitmap = appIcon.ToBitmap()
+        appIcon.Dispose()
 
         Me.picIcon.Image = bmp
     End Sub

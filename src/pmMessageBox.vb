@@ -9,7 +9,9 @@ Friend Class pmMessageBox
         Me.lblHeader.Text = If([String].IsNullOrEmpty(theTitle), "Error", theTitle)
         Me.StartPosition = FormStartPosition.CenterParent
         Me.txtDetailedMessage.Text = If([String].IsNullOrEmpty(theDetailMessage), "There are no details about this error", theDetailMessage)
-        Me.picIcon.Image = Me.CreateIcon32x32(theIcon).ToBitmap()
+        Using appIcon As Icon = Me.CreateIcon32x32(theIcon)
+            Me.picIcon.Image = appIcon.ToBitmap()
+        End Using
         Me.picIcon.Size = New System.Drawing.Size(32, 32)
     End Sub
 
@@ -26,7 +28,9 @@ Friend Class pmMessageBox
                 Me.txtDetailedMessage.Text = theText
             End If
         End If
-        Me.picIcon.Image = Me.CreateIcon32x32(theIcon).ToBitmap()
+        Using appIcon As Icon = Me.CreateIcon32x32(theIcon)
+            Me.picIcon.Image = appIcon.ToBitmap()
+        End Using
         Me.picIcon.Size = New System.Drawing.Size(32, 32)
     End Sub
 
