@@ -44,6 +44,7 @@ Friend Class pmMessageBox
     ''' <summary>
     ''' Any icon not listed, including None, gets the error icon. Information also covers Asterisk,
     ''' and Exclamation also covers Warning.
+    ''' Each call returns a new icon, which the caller disposes of.
     ''' </summary>
     Private Function CreateIcon32x32(ByVal theIconID As MessageBoxIcon) As Icon
         Select Case theIconID
