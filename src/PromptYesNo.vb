@@ -7,11 +7,9 @@ Friend Class PromptYesNo
         Me.lblHeader.Text = If(String.IsNullOrEmpty(theTitle), "Prompt", theTitle)
         Me.txtDetailedMessage.Text = theContents
         ' The 32x32 question icon becomes a bitmap for the PictureBox.
-        Dim appIcon As New System.Drawing.Icon(SystemIcons.Question, 32, 32), _
-            bmp As Bitmap = appIcon.ToBitmap()
+        Dim appIcon As New System.Drawing.Icon(SystemIcons.Question, 32, 32)
+        Me.picIcon.Image = appIcon.ToBitmap()
         appIcon.Dispose()
-
-        Me.picIcon.Image = bmp
     End Sub
 
     Private Sub OnYes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYes.Click
