@@ -6,9 +6,9 @@ Friend Class pmMessageBox
     Public Sub New(ByVal theTitle As String, ByVal theDetailMessage As String, Optional ByVal theIcon As MessageBoxIcon = MessageBoxIcon.Error)
         InitializeComponent()
         ' An empty title falls back to "Error", even for information and warning boxes.
-        Me.lblHeader.Text = If([String].IsNullOrEmpty(theTitle), "Error", theTitle)
+        Me.lblHeader.Text = If(String.IsNullOrEmpty(theTitle), "Error", theTitle)
         Me.StartPosition = FormStartPosition.CenterParent
-        Me.txtDetailedMessage.Text = If([String].IsNullOrEmpty(theDetailMessage), "There are no details about this error", theDetailMessage)
+        Me.txtDetailedMessage.Text = If(String.IsNullOrEmpty(theDetailMessage), "There are no details about this error", theDetailMessage)
         Using appIcon As Icon = Me.CreateIcon32x32(theIcon)
             Me.picIcon.Image = appIcon.ToBitmap()
         End Using
@@ -17,10 +17,10 @@ Friend Class pmMessageBox
 
     Public Sub New(ByVal theTitle As String, ByVal theText As String, ByVal isRtf As Boolean, Optional ByVal theIcon As MessageBoxIcon = MessageBoxIcon.Error)
         InitializeComponent()
-        Me.lblHeader.Text = If([String].IsNullOrEmpty(theTitle), "Error", theTitle)
+        Me.lblHeader.Text = If(String.IsNullOrEmpty(theTitle), "Error", theTitle)
         Me.StartPosition = FormStartPosition.CenterParent
         ' Empty text leaves the detail box as the designer set it, with no default message.
-        If Not [String].IsNullOrEmpty(theText) Then
+        If Not String.IsNullOrEmpty(theText) Then
             If isRtf Then
                 ' The text must be valid RTF for the Rtf property to accept it.
                 Me.txtDetailedMessage.Rtf = theText
