@@ -1,5 +1,5 @@
 Friend Class PromptToContinueBox
-#Region "Welcome"
+#Region "Constructor"
 
     Public Sub New(theTitle As String, theContents As String)
 
